@@ -1,0 +1,2 @@
+Partial Class 社員データ2006DataSet
+End Class
