@@ -1,0 +1,14 @@
+' Mono's settings provider reads My.Settings from the entry assembly's .config, and a test run has no entry assembly,
+' so the tests hand the program's My.Settings the values of the program's App.config (this test assembly's .config).
+Friend Module ProgramSettings
+
+    Friend Sub Load()
+        Dim settingsType = GetType(Form1).Assembly.GetType(GetType(Form1).Namespace & ".My.MySettings")
+        Dim settings = CType(settingsType.GetProperty("Default").GetValue(Nothing), ApplicationSettingsBase)
+        Dim section = CType(ConfigurationManager.GetSection("applicationSettings/" & settingsType.FullName), ClientSettingsSection)
+        For Each setting As SettingElement In section.Settings
+            settings(setting.Name) = setting.Value.ValueXml.InnerText
+        Next
+    End Sub
+
+End Module
