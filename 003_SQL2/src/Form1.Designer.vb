@@ -49,8 +49,7 @@ Partial Class Form1
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\社員データ2006.mdf;Inte" & _
-            "grated Security=True;Connect Timeout=30;User Instance=True"
+        Me.SqlConnection1.ConnectionString = Global.SQLアクセス2.My.MySettings.Default.社員データ2006ConnectionString
         Me.SqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'DataSet11

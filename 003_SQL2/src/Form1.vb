@@ -7,12 +7,16 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles Button1.Click
 
+        'Mono のグリッドは新規行が有効なままだと後から格納した行を表示しないため、格納の間だけ新規行を止める
+        DataGridView1.AllowUserToAddRows = False
+
         'データセット(=DataSet11)の内容をクリアする
         DataSet11.Clear()
 
         'データアダプタ(=SqlDataAdapter1)で
         'データセット(=DataSet11)にデータを格納する
         SqlDataAdapter1.Fill(DataSet11)
+        DataGridView1.AllowUserToAddRows = True
 
         'DataGridViewコントロールにデータを表示する（自動的に処理が行われます）
 

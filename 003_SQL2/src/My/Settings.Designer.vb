@@ -43,6 +43,17 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\社員データ2006.md"& _ 
+            "f;Integrated Security=True;Connect Timeout=30;User Instance=True"),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
+        Public ReadOnly Property 社員データ2006ConnectionString() As String
+            Get
+                Return CType(Me("社員データ2006ConnectionString"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
